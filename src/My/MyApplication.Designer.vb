@@ -1,5 +1,9 @@
 Namespace My
 
     Partial Friend Class MyApplication
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.exibirFontes.Form1
+        End Sub
     End Class
 End Namespace
