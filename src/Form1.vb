@@ -52,8 +52,16 @@ Public Class Form1
         Dim nome_fonte As String = "Times New Roman"
         If lstFonte.SelectedItem Is Nothing = False Then nome_fonte = lstFonte.SelectedItem.ToString
 
-        Dim fnt As New System.Drawing.Font(nome_fonte, tamanho, fst)
-        txtFonte.Font = fnt
+        ' A family that lacks the ticked style refuses the font; the sample then stays as it was.
+        Try
+            Dim fnt As New System.Drawing.Font(nome_fonte, tamanho, fst)
+            Dim anterior As System.Drawing.Font = txtFonte.Font
+            txtFonte.Font = fnt
+            ' The font replaced is disposed, unless it is the form's own, which the sample shows until then.
+            If anterior IsNot Me.Font Then anterior.Dispose()
+        Catch ex As ArgumentException
+
+        End Try
     End Sub
 
 End Class
