@@ -50,7 +50,7 @@ Public Class Form1
         If Not (tamanho > 0) Then tamanho = 8
 
         Dim nome_fonte As String = "Times New Roman"
-        If lstFonte.SelectedItem Is Nothing = False Then nome_fonte = lstFonte.SelectedItem.ToString
+        If lstFonte.SelectedItem IsNot Nothing Then nome_fonte = lstFonte.SelectedItem.ToString
 
         ' A family that lacks the ticked style refuses the font; the sample then stays as it was.
         Try
